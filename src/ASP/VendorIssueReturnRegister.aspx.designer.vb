@@ -3,6 +3,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()> _
     Public Class laundry_vendorissuereturnregister_aspx
         Inherits Global.Laundry_VendorIssueReturnRegister
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
 
@@ -522,7 +523,6 @@ Namespace ASP
             Me.updPanel1 = __ctrl
             __ctrl.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control11))
             __ctrl.ID = "updPanel1"
-            CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: 22px;")
             __ctrl.UpdateMode = System.Web.UI.UpdatePanelUpdateMode.Conditional
             Return __ctrl
         End Function
