@@ -556,6 +556,7 @@ Namespace ASP
             Me.updstock = __ctrl
             __ctrl.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control24))
             __ctrl.ID = "updstock"
+            __ctrl.UpdateMode = System.Web.UI.UpdatePanelUpdateMode.Conditional
             Return __ctrl
         End Function
 
