@@ -119,18 +119,10 @@ Partial Public Class Laundry_VendorIssueReturnRegister
                                 drFinal("Balance") = opnQty
                             Else
                                 ' With a zero carried balance, the day's net is issued minus
-                                ' returned, starting from zero.
+                                ' returned, starting from zero, and is carried in the found row.
                                 If IsNothing(dr) = False Then
                                     opnQty = CDbl(dr("Issued")) - CDbl(dr("Return"))
-
-                                    Dim Rw As DataRow = dtVenderStockData.NewRow()
-                                    Rw("SlNo") = ""
-                                    Rw("ItemName") = dr("itemName")
-                                    Rw("item_code") = dr("item_code")
-                                    Rw("Issued") = dr("Issued")
-                                    Rw("Return") = dr("Issued")
-                                    Rw("Balance") = opnQty
-                                    dtVenderStockData.Rows.Add(Rw)
+                                    drFinal("Balance") = opnQty
                                 End If
 
                             End If
