@@ -14,7 +14,13 @@ Partial Public Class Laundry_VendorIssueReturnRegister
         objGenFun.CheckSession()
         If Page.IsPostBack = False Then
             Try
-
+                ' The vendors (code and name) go to the page's script, which offers them in txtVendor.
+                Dim objLaund As New LaundryBLL
+                Dim lstVendor As New List(Of Object)
+                For Each drVendor As DataRow In objLaund.GetVenderList().Rows
+                    lstVendor.Add(New With {.code = drVendor("VENDORCODE"), .name = drVendor("VENDORNAME")})
+                Next
+                RunScript("SetVendors(" & New System.Web.Script.Serialization.JavaScriptSerializer().Serialize(lstVendor) & ");", True)
             Catch ex As Exception
                 objGenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             End Try
@@ -186,6 +192,33 @@ Partial Public Class Laundry_VendorIssueReturnRegister
         hidVendorCode.Value = ""
         txtVendor.Focus()
     End Sub
+
+    ''' <summary>
+    ''' Posted by the page's script once a vendor is chosen and both dates are filled: shows the
+    ''' vendor's opening stock as on the from date and each day's issues and returns.
+    ''' </summary>
+    Protected Sub BTNforClear_Click(sender As Object, e As EventArgs) Handles BTNforClear.Click
+        Try
+            Dim _fdate As Date = Date.ParseExact(txtDateFrom.Value.Trim(), "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim _todate As Date = Date.ParseExact(txtToDate.Value.Trim(), "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim objLaund As New LaundryBLL
+            rptOpenBal.DataSource = objLaund.GetVenderOpenStock(hidVendorCode.Value.Trim(), _fdate)
+            rptOpenBal.DataBind()
+            DivVenderName.InnerText = txtVendor.Value
+            lblOpnStock.InnerText = txtDateFrom.Value.Trim()
+            Dim _strHTML As String = LoadDailyStock(_fdate, _todate)
+            divStock.InnerHtml = _strHTML
+            If IsNothing(_strHTML) = False AndAlso _strHTML.Length = 0 Then
+                DivNoStock.InnerText = "The vendor had no issue or return from " & txtDateFrom.Value.Trim() & " to " & txtToDate.Value.Trim() & "."
+            Else
+                DivNoStock.InnerText = ""
+            End If
+            divRepeater.Visible = True
+        Catch ex As Exception
+            objGenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+        End Try
+    End Sub
+
     Private Sub RunScript(ByVal Script As String, Optional ByVal addScriptTag As Boolean = False)
         If addScriptTag = True Then
             ' When requested, the script is deferred until the DOM is ready.

@@ -54,6 +54,11 @@ Namespace Cylaza.Mediware.CAS.Domain
                            New NpgsqlParameter("itemGroup", itemGroup), New NpgsqlParameter("status", status))
         End Function
 
+        ''' <summary>The laundry vendors, VENDORCODE and VENDORNAME, by name.</summary>
+        Public Function GetVenderList() As DataTable
+            Return GetData("SELECT vendor_code AS ""VENDORCODE"", vendor_name AS ""VENDORNAME"" FROM laundry_vendor ORDER BY vendor_name")
+        End Function
+
         Private Function GetData(ByVal strSql As String, ByVal ParamArray arrParameters() As NpgsqlParameter) As DataTable
             Dim dtData As New DataTable
             Using objConnection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Laundry").ConnectionString)
