@@ -18,6 +18,7 @@ if [ -n "$missing" ]; then
     apt-get update -q
     DEBIAN_FRONTEND=noninteractive apt-get install -y -q $missing
 fi
+(cd "$site" && npm install --no-audit --no-fund)
 dotnet build "$site/App.vbproj" -nologo -v q
 
 work=$(mktemp -d)
@@ -54,6 +55,10 @@ http {
     server {
         listen 127.0.0.1:$port;
         root $site;
+        location /node_modules/ {}
+        location = /Scripts/calendar.js { alias $root/stubs/calendar.js; }
+        location = /jqueryui/css/cupertino/jquery-ui-1.10.0.custom.css { alias $site/node_modules/jquery-ui/dist/themes/cupertino/jquery-ui.css; }
+        location /jqueryui/css/cupertino/images/ { alias $site/node_modules/jquery-ui/dist/themes/cupertino/images/; }
         location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param PATH_INFO "";
