@@ -18,9 +18,9 @@ Public Class PageTests
 
     <Fact>
     Public Sub ClearEmptiesVendorVendorCodeAndDates()
-        Dim site As New Site()
-        site.SignInAndOpen()
-        Dim delta = site.PostBack("cmdClear", "Acme Linen", "V1", "01/03/2026", "05/03/2026")
+        Dim browser As New Site()
+        browser.SignInAndOpen()
+        Dim delta = browser.PostBack("cmdClear", "Acme Linen", "V1", "01/03/2026", "05/03/2026")
         Assert.Contains("id=""txtVendor""", delta)
         For Each id In {"txtVendor", "hidVendorCode", "txtDateFrom", "txtToDate"}
             Assert.Equal("", Site.InputValue(delta, id))
@@ -29,9 +29,9 @@ Public Class PageTests
 
     <Fact>
     Public Sub CloseAnswersWithScriptThatClosesTheParentDialog()
-        Dim site As New Site()
-        site.SignInAndOpen()
-        Assert.Contains("window.parent.$('#CallingPageDiv').dialog('close');", site.PostBack("cmdClose", "", "", "", ""))
+        Dim browser As New Site()
+        browser.SignInAndOpen()
+        Assert.Contains("window.parent.$('#CallingPageDiv').dialog('close');", browser.PostBack("cmdClose", "", "", "", ""))
     End Sub
 
 End Class

@@ -42,9 +42,9 @@ Public Class Site
 
     ''' <summary>The text that a reader sees between two marks of the HTML, spaces collapsed.</summary>
     Public Shared Function TextBetween(html As String, fromMark As String, toMark As String) As String
-        Dim start = html.IndexOf(fromMark)
-        Dim part = html.Substring(start, html.IndexOf(toMark, start) - start)
-        Return Regex.Replace(WebUtility.HtmlDecode(Regex.Replace("<" & part, "<[^>]*>", " ")), "\s+", " ").Trim()
+        Dim start = html.LastIndexOf("<", html.IndexOf(fromMark))
+        Dim part = html.Substring(start, html.LastIndexOf("<", html.IndexOf(toMark, start)) - start)
+        Return Regex.Replace(WebUtility.HtmlDecode(Regex.Replace(part, "<[^>]*>", " ")), "\s+", " ").Trim()
     End Function
 
     Public Shared Sub Execute(sql As String, ParamArray values() As Object)
