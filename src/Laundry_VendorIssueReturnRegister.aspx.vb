@@ -111,7 +111,7 @@ Partial Public Class Laundry_VendorIssueReturnRegister
 
                         ' Only the first matching row per item per day is used. Any other row for
                         ' the same item and day is ignored.
-                        dr = dtRegisterData.Select("Date='" & TD & "' and item_Code='" & dtItem.Rows(i)("ITEMCODE") & "' ").FirstOrDefault
+                        dr = dtRegisterData.Select("Date='" & TD.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' and item_Code='" & dtItem.Rows(i)("ITEMCODE") & "' ").FirstOrDefault
                         drFinal = dtVenderStockData.Select(" item_Code='" & dtItem.Rows(i)("ITEMCODE") & "'").FirstOrDefault()
                         If IsNothing(drFinal) = False Then
                             ' A nonzero carried balance is rolled forward. For example, balance
