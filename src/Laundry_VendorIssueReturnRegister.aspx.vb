@@ -143,7 +143,7 @@ Partial Public Class Laundry_VendorIssueReturnRegister
                                 Rw("ItemName") = dr("itemName")
                                 Rw("item_code") = dr("item_code")
                                 Rw("Issued") = dr("Issued")
-                                Rw("Return") = dr("Issued")
+                                Rw("Return") = dr("Return")
                                 Rw("Balance") = opnQty
                                 dtVenderStockData.Rows.Add(Rw)
 
