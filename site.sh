@@ -70,8 +70,9 @@ http {
 EOF
 # The tests run the site under en-US, whose short date puts the month first, so that they show the
 # page's dd/MM/yyyy dates do not rest on the server's culture.
-[ "$mode" != test ] || export LANG=en_US.UTF-8
-fastcgi-mono-server4 /applications=/:"$site" /socket=tcp:127.0.0.1:$fcgi_port >"$work/mono.log" 2>&1 &
+lang=${LANG:-}
+[ "$mode" != test ] || lang=en_US.UTF-8
+LANG=$lang fastcgi-mono-server4 /applications=/:"$site" /socket=tcp:127.0.0.1:$fcgi_port >"$work/mono.log" 2>&1 &
 pids+=($!)
 nginx -c "$work/nginx.conf" -p "$work" &
 pids+=($!)
