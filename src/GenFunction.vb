@@ -23,7 +23,7 @@ Public Class GenFunction
     ''' App_Data/ErrorLog.txt.
     ''' </summary>
     Public Sub AddToLogFile(ByVal strMessage As String, ByVal ex As Exception, ByVal strValue1 As String, ByVal strValue2 As String)
-        Dim strLine As String = Date.Now.ToString("dd/MM/yyyy HH:mm:ss") & " | " & strMessage & " | " & strValue1 & " | " & strValue2 & " | " & Convert.ToString(ex).Replace(Environment.NewLine, " ")
+        Dim strLine As String = Date.Now.ToString("dd/MM/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & " | " & strMessage & " | " & strValue1 & " | " & strValue2 & " | " & Convert.ToString(ex).Replace(Environment.NewLine, " ")
         File.AppendAllText(HostingEnvironment.MapPath("~/App_Data/ErrorLog.txt"), strLine & Environment.NewLine)
     End Sub
 
