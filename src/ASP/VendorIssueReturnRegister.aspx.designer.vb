@@ -441,9 +441,9 @@ Namespace ASP
             Dim issuedLiteral As System.Web.UI.DataBoundLiteralControl
             Dim issuedHidden As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim returnLiteral As System.Web.UI.DataBoundLiteralControl
-            Dim ironingRateHidden As System.Web.UI.HtmlControls.HtmlInputHidden
+            Dim returnHidden As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim balanceLiteral As System.Web.UI.DataBoundLiteralControl
-            Dim returnedHidden As System.Web.UI.HtmlControls.HtmlInputHidden
+            Dim balanceHidden As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
             __parser.AddParsedSubObject(nameLiteral)
             itemNameHidden = Me.__BuildControl__control15()
@@ -457,12 +457,12 @@ Namespace ASP
             __parser.AddParsedSubObject(issuedHidden)
             returnLiteral = Me.__BuildControl__control19()
             __parser.AddParsedSubObject(returnLiteral)
-            ironingRateHidden = Me.__BuildControl__control20()
-            __parser.AddParsedSubObject(ironingRateHidden)
+            returnHidden = Me.__BuildControl__control20()
+            __parser.AddParsedSubObject(returnHidden)
             balanceLiteral = Me.__BuildControl__control21()
             __parser.AddParsedSubObject(balanceLiteral)
-            returnedHidden = Me.__BuildControl__control22()
-            __parser.AddParsedSubObject(returnedHidden)
+            balanceHidden = Me.__BuildControl__control22()
+            __parser.AddParsedSubObject(balanceHidden)
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    "))
         End Sub
 
@@ -617,7 +617,7 @@ Namespace ASP
             Dim buttons As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim repeaterDiv As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim message As System.Web.UI.WebControls.Label
-            Dim clearButton As System.Web.UI.WebControls.Button
+            Dim registerButton As System.Web.UI.WebControls.Button
             Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
             __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20167, 455, True))
             entryRow = Me.__BuildControlDataEntryRow_1()
@@ -638,8 +638,8 @@ Namespace ASP
             message = Me.__BuildControlLBLmsg()
             __parser.AddParsedSubObject(message)
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                "))
-            clearButton = Me.__BuildControlBTNforClear()
-            __parser.AddParsedSubObject(clearButton)
+            registerButton = Me.__BuildControlBTNforClear()
+            __parser.AddParsedSubObject(registerButton)
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
         End Sub
 
